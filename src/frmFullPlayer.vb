@@ -27,7 +27,9 @@ Public Class frmFullPlayer
     Private Sub frmEgyPlayer_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         On Error Resume Next
         Write_FileList()
-        Application.Exit()
+        ' Application.Exit raises FormClosing again with ApplicationExitCall; under Mono that would
+        ' call Application.Exit over and over.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub frmEgyPlayer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
