@@ -86,6 +86,8 @@ Partial Class frmFullPlayer
         Me.ToolStripSeparator28 = New System.Windows.Forms.ToolStripSeparator
         Me.MNU5001 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator29 = New System.Windows.Forms.ToolStripSeparator
+        Me.MNU5002 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator35 = New System.Windows.Forms.ToolStripSeparator
         Me.ListBox2 = New System.Windows.Forms.ListBox
         Me.ContextMenuStrip2 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.MNUPLAY = New System.Windows.Forms.ToolStripMenuItem
@@ -99,9 +101,13 @@ Partial Class frmFullPlayer
         Me.TrackBar1 = New System.Windows.Forms.TrackBar
         Me.NextButton = New PinkieControls.ButtonXP
         Me.PreviousButton = New PinkieControls.ButtonXP
+        Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
+        Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.MNUOPEN = New System.Windows.Forms.ToolStripMenuItem
         CType(Me.AxWindowsMediaPlayer1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MenuStrip1.SuspendLayout()
         Me.ContextMenuStrip2.SuspendLayout()
+        Me.ContextMenuStrip1.SuspendLayout()
         CType(Me.TrackBar1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -461,7 +467,7 @@ Partial Class frmFullPlayer
         '
         'MNU5000
         '
-        Me.MNU5000.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator28, Me.MNU5001, Me.ToolStripSeparator29})
+        Me.MNU5000.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator28, Me.MNU5001, Me.ToolStripSeparator29, Me.MNU5002, Me.ToolStripSeparator35})
         Me.MNU5000.Name = "MNU5000"
         Me.MNU5000.Size = New System.Drawing.Size(70, 26)
         Me.MNU5000.Text = "مساعدة"
@@ -481,6 +487,17 @@ Partial Class frmFullPlayer
         '
         Me.ToolStripSeparator29.Name = "ToolStripSeparator29"
         Me.ToolStripSeparator29.Size = New System.Drawing.Size(159, 6)
+        '
+        'MNU5002
+        '
+        Me.MNU5002.Name = "MNU5002"
+        Me.MNU5002.Size = New System.Drawing.Size(162, 26)
+        Me.MNU5002.Text = "Media Player Classic"
+        '
+        'ToolStripSeparator35
+        '
+        Me.ToolStripSeparator35.Name = "ToolStripSeparator35"
+        Me.ToolStripSeparator35.Size = New System.Drawing.Size(159, 6)
         '
         'ListBox2
         '
@@ -587,6 +604,27 @@ Partial Class frmFullPlayer
         Me.PreviousButton.TabIndex = 494
         Me.PreviousButton.Text = "> "
         '
+        'NotifyIcon1
+        '
+        Me.NotifyIcon1.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.NotifyIcon1.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.NotifyIcon1.Text = "المشغل الشامل"
+        Me.NotifyIcon1.Visible = True
+        '
+        'ContextMenuStrip1
+        '
+        Me.ContextMenuStrip1.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MNUOPEN})
+        Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
+        Me.ContextMenuStrip1.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.ContextMenuStrip1.Size = New System.Drawing.Size(141, 30)
+        '
+        'MNUOPEN
+        '
+        Me.MNUOPEN.Name = "MNUOPEN"
+        Me.MNUOPEN.Size = New System.Drawing.Size(140, 26)
+        Me.MNUOPEN.Text = "فتح"
+        '
         'frmEgyPlayer
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(12.0!, 22.0!)
@@ -615,6 +653,7 @@ Partial Class frmFullPlayer
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
         Me.ContextMenuStrip2.ResumeLayout(False)
+        Me.ContextMenuStrip1.ResumeLayout(False)
         CType(Me.TrackBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -698,5 +737,10 @@ Partial Class frmFullPlayer
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MNU4006 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator34 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MNU5002 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator35 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents MNUOPEN As System.Windows.Forms.ToolStripMenuItem
 
 End Class

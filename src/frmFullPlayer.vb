@@ -119,7 +119,7 @@ Public Class frmFullPlayer
         m_XmlWriter.Close()
     End Sub
 
-    Private Sub MNUOPEN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MNUOPEN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUOPEN.Click
         On Error Resume Next
         Me.WindowState = FormWindowState.Normal
         Me.Show()
@@ -159,12 +159,12 @@ Public Class frmFullPlayer
 
                     Dim FullPath As String = OpenFileDialog1.FileNames(i - 1)
 
-                    ' Takes the text after the last backslash, then cuts it at the first dot. For
-                    ' "C:\Music\song.mp3" (length 17) the reversed string has "\" at 8,
-                    ' Substring(17 - 8 = 9) gives "song.mp3", and IndexOf(".") = 4 gives "song".
-                    ' "my.song.mp3" yields "my".
+                    ' Takes the text after the last directory separator ("\" on Windows, "/" under
+                    ' Mono on Linux), then cuts it at the first dot. For "C:\Music\song.mp3"
+                    ' (length 17) the reversed string has "\" at 8, Substring(17 - 8 = 9) gives
+                    ' "song.mp3", and IndexOf(".") = 4 gives "song". "my.song.mp3" yields "my".
                     Dim backword As String = StrReverse(FullPath)
-                    Dim after As String = FullPath.Substring(Len(FullPath) - (backword.IndexOf("\")))
+                    Dim after As String = FullPath.Substring(Len(FullPath) - (backword.IndexOf(System.IO.Path.DirectorySeparatorChar)))
                     Dim FileName As String = Strings.Left(after, after.IndexOf("."))
                     ListBox2.Items.Add(FileName)
                 Next
@@ -387,7 +387,7 @@ Public Class frmFullPlayer
         System.Diagnostics.Process.Start(Application.StartupPath & "\Help.mht")
     End Sub
 
-    Private Sub MNU5002_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MNU5002_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNU5002.Click
         On Error Resume Next
         System.Diagnostics.Process.Start(Application.StartupPath & "\MPClassic.exe")
         Me.Hide()

@@ -28,7 +28,7 @@ Public Class frmFullPlayerTests
         Return Player
     End Function
 
-    ''' <summary>Answers the modal dialog with this title once it shows: types text and presses OK, or cancels when text is Nothing.</summary>
+    ''' <summary>Answers the modal dialog with this title once it shows: types text and accepts it, or cancels when text is Nothing.</summary>
     Private Shared Sub Answer(ByVal title As String, ByVal text As String)
         Dim timer As New Timer With {.Interval = 100, .Enabled = True}
         AddHandler timer.Tick,
@@ -39,11 +39,31 @@ Public Class frmFullPlayerTests
                 If text Is Nothing Then
                     dialog.DialogResult = DialogResult.Cancel
                 Else
-                    dialog.Controls.OfType(Of TextBox)().First().Text = text
-                    dialog.DialogResult = DialogResult.OK
+                    dialog.ActiveControl.Text = text
+                    dialog.AcceptButton.PerformClick()
                 End If
             End Sub
     End Sub
+
+    Private Declare Function open Lib "libc" (ByVal path As String, ByVal flags As Integer, ByVal mode As Integer) As Integer
+    Private Declare Function dup Lib "libc" (ByVal fd As Integer) As Integer
+    Private Declare Function dup2 Lib "libc" (ByVal fd As Integer, ByVal fd2 As Integer) As Integer
+    Private Declare Function close Lib "libc" (ByVal fd As Integer) As Integer
+
+    ''' <summary>What the programs that the action starts print: they take over this process's
+    ''' standard output, which goes to a file while the action runs.</summary>
+    Private Function Printed(ByVal action As Action) As String
+        Dim file As String = Path.Combine(Folder, "printed.txt")
+        Dim output As Integer = open(file, &H241, &O644)
+        Dim saved As Integer = dup(1)
+        dup2(output, 1)
+        action()
+        dup2(saved, 1)
+        close(output)
+        close(saved)
+        WaitFor(Function() IO.File.ReadAllText(file).EndsWith(vbLf))
+        Return IO.File.ReadAllText(file).Trim()
+    End Function
 
     Private Shared Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
         Dim clock As Stopwatch = Stopwatch.StartNew()
@@ -176,5 +196,57 @@ Public Class frmFullPlayerTests
         player.MNUCLEARALL.PerformClick()
         Assert.Empty(player.ListBox1.Items)
         Assert.Empty(player.ListBox2.Items)
+    End Sub
+
+    <Fact>
+    Public Sub ChoosePlaylist_WithSeveralFiles_ReplacesThePlaylistAndPlaysTheFirst()
+        Dim first As String = Wav("my.song", 1)
+        Dim second As String = Wav("second", 1)
+        Dim player As frmFullPlayer = Start("/music/old.mp3")
+        Answer("Open", """" & first & """ """ & second & """")
+        player.MNU1001.PerformClick()
+        Assert.Equal({first, second}, player.ListBox1.Items.Cast(Of String)())
+        Assert.Equal({"my", "second"}, player.ListBox2.Items.Cast(Of String)())
+        Assert.Equal(first, player.AxWindowsMediaPlayer1.URL)
+    End Sub
+
+    <Fact>
+    Public Sub ChoosePlaylist_WithOneFile_PlaysItWithoutAddingIt()
+        Dim chosen As String = Wav("chosen", 1)
+        Dim player As frmFullPlayer = Start("/music/old.mp3")
+        Answer("Open", chosen)
+        player.MNU1001.PerformClick()
+        Assert.Equal(chosen, player.AxWindowsMediaPlayer1.URL)
+        Assert.Equal({"/music/old.mp3"}, player.ListBox1.Items.Cast(Of String)())
+    End Sub
+
+    <Fact>
+    Public Sub RealPlayerStream_StartsRealPlayerWithIt_AndHides()
+        Dim player As frmFullPlayer = Start()
+        Assert.Equal("realplay.exe rtsp://us.nbn.nilehelpdesk.com/broadcast/iqraa/iqraa.smil", Printed(AddressOf player.MNU4002.PerformClick))
+        Assert.False(player.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Help_HasHelpMhtBesideTheProgram()
+        Dim player As frmFullPlayer = Start()
+        player.MNU5001.PerformClick()
+        Assert.Contains("المشغل الشامل", IO.File.ReadAllText(Path.Combine(Application.StartupPath, "Help.mht")))
+    End Sub
+
+    <Fact>
+    Public Sub TrayMenuOpen_ShowsTheHiddenWindowAgain()
+        Dim player As frmFullPlayer = Start()
+        player.Hide()
+        player.NotifyIcon1.ContextMenuStrip.Items("MNUOPEN").PerformClick()
+        Assert.True(player.Visible)
+        Assert.Equal(FormWindowState.Normal, player.WindowState)
+    End Sub
+
+    <Fact>
+    Public Sub MediaPlayerClassic_StartsItFromTheProgramFolder_AndHides()
+        Dim player As frmFullPlayer = Start()
+        Assert.Equal("MPClassic.exe", Printed(AddressOf player.MNU5000.DropDownItems("MNU5002").PerformClick))
+        Assert.False(player.Visible)
     End Sub
 End Class
