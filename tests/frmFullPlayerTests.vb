@@ -74,14 +74,14 @@ Public Class frmFullPlayerTests
         Return condition()
     End Function
 
-    ''' <summary>A silent 8 kHz, 8-bit mono WAV file of this many seconds, in the test's folder.</summary>
-    Private Function Wav(ByVal name As String, ByVal seconds As Integer) As String
+    ''' <summary>A silent 8 kHz, 8-bit mono WAV file one second long, in the test's folder.</summary>
+    Private Function Wav(ByVal name As String) As String
         Dim file As String = Path.Combine(Folder, name & ".wav")
         Using writer As New BinaryWriter(IO.File.Create(file))
-            writer.Write("RIFF".ToCharArray()) : writer.Write(36 + 8000 * seconds) : writer.Write("WAVEfmt ".ToCharArray())
+            writer.Write("RIFF".ToCharArray()) : writer.Write(8036) : writer.Write("WAVEfmt ".ToCharArray())
             writer.Write(16) : writer.Write(CShort(1)) : writer.Write(CShort(1)) : writer.Write(8000) : writer.Write(8000)
-            writer.Write(CShort(1)) : writer.Write(CShort(8)) : writer.Write("data".ToCharArray()) : writer.Write(8000 * seconds)
-            writer.Write(Enumerable.Repeat(CByte(128), 8000 * seconds).ToArray())
+            writer.Write(CShort(1)) : writer.Write(CShort(8)) : writer.Write("data".ToCharArray()) : writer.Write(8000)
+            writer.Write(Enumerable.Repeat(CByte(128), 8000).ToArray())
         End Using
         Return file
     End Function
@@ -168,8 +168,8 @@ Public Class frmFullPlayerTests
 
     <Fact>
     Public Sub TrackEnd_PlaysTheNextEntry_AndTheFirstAfterTheLast()
-        Dim first As String = Wav("first", 1)
-        Dim second As String = Wav("second", 1)
+        Dim first As String = Wav("first")
+        Dim second As String = Wav("second")
         Dim player As frmFullPlayer = Start(first, second)
         player.ListBox2.SelectedIndex = 0
         player.MNUPLAY.PerformClick()
@@ -200,8 +200,8 @@ Public Class frmFullPlayerTests
 
     <Fact>
     Public Sub ChoosePlaylist_WithSeveralFiles_ReplacesThePlaylistAndPlaysTheFirst()
-        Dim first As String = Wav("my.song", 1)
-        Dim second As String = Wav("second", 1)
+        Dim first As String = Wav("my.song")
+        Dim second As String = Wav("second")
         Dim player As frmFullPlayer = Start("/music/old.mp3")
         Answer("Open", """" & first & """ """ & second & """")
         player.MNU1001.PerformClick()
@@ -212,7 +212,7 @@ Public Class frmFullPlayerTests
 
     <Fact>
     Public Sub ChoosePlaylist_WithOneFile_PlaysItWithoutAddingIt()
-        Dim chosen As String = Wav("chosen", 1)
+        Dim chosen As String = Wav("chosen")
         Dim player As frmFullPlayer = Start("/music/old.mp3")
         Answer("Open", chosen)
         player.MNU1001.PerformClick()
