@@ -22,7 +22,6 @@ Namespace Global.AxWMPLib
 
         Public Sub New()
             BackColor = Color.Black
-            ForeColor = Color.White
         End Sub
 
         Public Property URL As String
