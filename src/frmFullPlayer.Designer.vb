@@ -114,7 +114,7 @@ Partial Class frmFullPlayer
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.AddExtension = False
-        Me.OpenFileDialog1.FileName = "OpenFileDialog1"
+        Me.OpenFileDialog1.FileName = ""
         Me.OpenFileDialog1.Multiselect = True
         Me.OpenFileDialog1.RestoreDirectory = True
         '

@@ -39,7 +39,7 @@ Public Class frmFullPlayer
         ListBox1.Items.Clear()
         ListBox2.Items.Clear()
         AxWindowsMediaPlayer1.stretchToFit = True
-        AxWindowsMediaPlayer1.settings.volume = 300
+        AxWindowsMediaPlayer1.settings.volume = 100
         AxWindowsMediaPlayer1.Ctlenabled = True
         AxWindowsMediaPlayer1.playlistCollection.getAll()
         'النازل class metod لقراءة اسماء الملفات
@@ -162,10 +162,11 @@ Public Class frmFullPlayer
                     ' Takes the text after the last directory separator ("\" on Windows, "/" under
                     ' Mono on Linux), then cuts it at the first dot. For "C:\Music\song.mp3"
                     ' (length 17) the reversed string has "\" at 8, Substring(17 - 8 = 9) gives
-                    ' "song.mp3", and IndexOf(".") = 4 gives "song". "my.song.mp3" yields "my".
+                    ' "song.mp3", and the text before its first dot gives "song". "my.song.mp3"
+                    ' yields "my", and a name with no dot is kept whole.
                     Dim backword As String = StrReverse(FullPath)
                     Dim after As String = FullPath.Substring(Len(FullPath) - (backword.IndexOf(System.IO.Path.DirectorySeparatorChar)))
-                    Dim FileName As String = Strings.Left(after, after.IndexOf("."))
+                    Dim FileName As String = Split(after, ".")(0)
                     ListBox2.Items.Add(FileName)
                 Next
                 ListBox1.SelectedIndex = 0
@@ -332,8 +333,8 @@ Public Class frmFullPlayer
         ' Aligns ListBox1 with the user's selection in ListBox2 before removing, so the path and
         ' the title of one entry go together.
         ListBox1.SelectedIndex = ListBox2.SelectedIndex
-        ListBox1.Items.Remove(ListBox1.SelectedItem)
-        ListBox2.Items.Remove(ListBox2.SelectedItem)
+        ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
+        ListBox2.Items.RemoveAt(ListBox2.SelectedIndex)
     End Sub
 
     Private Sub MNUCLEARALL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUCLEARALL.Click

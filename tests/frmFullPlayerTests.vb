@@ -211,9 +211,12 @@ Public Class frmFullPlayerTests
     End Sub
 
     <Fact>
-    Public Sub ChoosePlaylist_WithOneFile_PlaysItWithoutAddingIt()
+    Public Sub ChoosePlaylist_CancelPlaysNothing_AndOneFilePlaysWithoutBeingAdded()
         Dim chosen As String = Wav("chosen")
         Dim player As frmFullPlayer = Start("/music/old.mp3")
+        Answer("Open", Nothing)
+        player.MNU1001.PerformClick()
+        Assert.Equal("", player.AxWindowsMediaPlayer1.URL)
         Answer("Open", chosen)
         player.MNU1001.PerformClick()
         Assert.Equal(chosen, player.AxWindowsMediaPlayer1.URL)
