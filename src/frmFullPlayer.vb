@@ -135,7 +135,7 @@ Public Class frmFullPlayer
             Return True
         End If
         ' On failure the message is shown and the caller leaves the current playback unchanged.
-        Dim InterAlert As Integer = MessageBox.Show("الانترنت لاتعمل ", "الانترنت", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
+        MessageBox.Show("الانترنت لاتعمل ", "الانترنت", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
         Return False
     End Function
 
