@@ -323,7 +323,6 @@ Public Class frmFullPlayer
         ' ListBox2 is the list the user sees and clicks, so its index is copied to ListBox1 to
         ' fetch the matching full path.
         ListBox1.SelectedIndex = ListBox2.SelectedIndex
-        ListBox1.SelectedIndex = ListBox2.SelectedIndex
         AxWindowsMediaPlayer1.URL = ListBox1.SelectedItem
         AxWindowsMediaPlayer1.Ctlcontrols.play()
     End Sub
