@@ -91,17 +91,17 @@ Public Class frmFullPlayer
         On Error Resume Next
         ' Overwrites FileList.xml in the working directory as UTF-16, so Arabic titles survive the
         ' round trip through Read_FileList.
-        Dim m_XmlWriter As New XmlTextWriter("FileList.xml", System.Text.Encoding.Unicode)
-        m_XmlWriter.Formatting = Formatting.Indented
-        m_XmlWriter.Indentation = 3
-        m_XmlWriter.WriteStartDocument()
-        m_XmlWriter.WriteStartElement("List")
+        Dim writer As New XmlTextWriter("FileList.xml", System.Text.Encoding.Unicode)
+        writer.Formatting = Formatting.Indented
+        writer.Indentation = 3
+        writer.WriteStartDocument()
+        writer.WriteStartElement("List")
         Dim i As Integer
         For i = 0 To ListBox1.Items.Count - 1
             ' Read_FileList ignores element names and matches only the attribute names, so
             ' renaming this element still loads, but renaming either attribute leaves a list
             ' empty.
-            m_XmlWriter.WriteStartElement("All_AudioAndVideo_File")
+            writer.WriteStartElement("All_AudioAndVideo_File")
             Dim File_FullPath As String = ""
             Dim Title As String = ""
             ' Both lists are walked by the same index, so this relies on ListBox2 holding exactly
@@ -111,12 +111,12 @@ Public Class frmFullPlayer
             ListBox2.SetSelected(i, True)
             File_FullPath = ListBox1.SelectedItem
             Title = ListBox2.SelectedItem
-            m_XmlWriter.WriteAttributeString("File_FullPath", File_FullPath)
-            m_XmlWriter.WriteAttributeString("Title", Title)
-            m_XmlWriter.WriteEndElement()
+            writer.WriteAttributeString("File_FullPath", File_FullPath)
+            writer.WriteAttributeString("Title", Title)
+            writer.WriteEndElement()
         Next
-        m_XmlWriter.WriteEndElement()
-        m_XmlWriter.Close()
+        writer.WriteEndElement()
+        writer.Close()
     End Sub
 
     Private Sub MNUOPEN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUOPEN.Click
