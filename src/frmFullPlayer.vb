@@ -164,8 +164,8 @@ Public Class frmFullPlayer
                     ' (length 17) the reversed string has "\" at 8, Substring(17 - 8 = 9) gives
                     ' "song.mp3", and the text before its first dot gives "song". "my.song.mp3"
                     ' yields "my", and a name with no dot is kept whole.
-                    Dim backword As String = StrReverse(FullPath)
-                    Dim after As String = FullPath.Substring(Len(FullPath) - (backword.IndexOf(System.IO.Path.DirectorySeparatorChar)))
+                    Dim backward As String = StrReverse(FullPath)
+                    Dim after As String = FullPath.Substring(Len(FullPath) - (backward.IndexOf(System.IO.Path.DirectorySeparatorChar)))
                     Dim FileName As String = Split(after, ".")(0)
                     ListBox2.Items.Add(FileName)
                 Next
