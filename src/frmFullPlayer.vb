@@ -183,11 +183,11 @@ Public Class frmFullPlayer
 
     Private Sub MNU1002_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNU1002.Click
         On Error Resume Next
-        Dim x As String
-        x = InputBox("ادخل عنوان الرابط", "Open Url")
+        Dim url As String
+        url = InputBox("ادخل عنوان الرابط", "Open Url")
         ' InputBox returns "" on Cancel, so Cancel and empty input both do nothing.
-        If Len(x) > 0 Then
-            AxWindowsMediaPlayer1.URL = x
+        If Len(url) > 0 Then
+            AxWindowsMediaPlayer1.URL = url
         Else
             Exit Sub
         End If
