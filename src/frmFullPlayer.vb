@@ -2,7 +2,6 @@
 
 Imports System.Xml
 Imports Microsoft.Win32
-Imports System.IO.File
 
 
 #End Region
